@@ -44,6 +44,20 @@ Public Class AppFixture
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Presses the text-to-codes button once the code boxes have been painted. Its three threads
+    ''' write the boxes directly, and under Mono a box must not be painting meanwhile, which is how
+    ''' a user meets them: painted long before the click.
+    ''' </summary>
+    Public Sub ToCodes()
+        Run(Sub()
+                For Each box In {Form.txtNumH, Form.txtNumD, Form.txtUni}
+                    box.Update()
+                Next
+                Form.btnASC2NUM.PerformClick()
+            End Sub)
+    End Sub
+
     ''' <summary>Empties the four boxes and puts back the designer's separators and options.</summary>
     Public Sub Fresh()
         Run(Sub()

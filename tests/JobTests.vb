@@ -14,8 +14,8 @@ Public Class JobTests
         app.Run(Sub()
                     f.txtNumH.Text = "" : f.txtNumD.Text = "" : f.txtUni.Text = ""
                     f.txtAscii.Text = text
-                    f.btnASC2NUM.PerformClick()
                 End Sub)
+        app.ToCodes()
         app.WaitFor(Function() f.txtNumH.Text <> "" AndAlso f.txtNumD.Text <> "" AndAlso f.txtUni.Text <> "")
         Return app.Get(Function() New String() {f.txtNumH.Text, f.txtNumD.Text, f.txtUni.Text})
     End Function

@@ -56,8 +56,8 @@ Public Class RuleTests
     Public Sub EmptyInputGivesEmptyOutputAndNoMessage()
         app.Run(Sub()
                     f.txtNumH.Text = "x" : f.txtNumD.Text = "x" : f.txtUni.Text = "x"
-                    f.btnASC2NUM.PerformClick()
                 End Sub)
+        app.ToCodes()
         app.WaitFor(Function() f.txtNumH.Text = "" AndAlso f.txtNumD.Text = "" AndAlso f.txtUni.Text = "")
         For Each pair In {Tuple.Create(f.txtNumH, f.btnNumH2ASC), Tuple.Create(f.txtNumD, f.btnNumD2ASC), Tuple.Create(f.txtUni, f.btnUni2ASC)}
             app.Run(Sub() f.txtAscii.Text = "x")
@@ -87,8 +87,8 @@ Public Class RuleTests
                     f.txtNumH.Text = "x" : f.txtNumD.Text = ""
                     f.cbxNumH.CheckState = CheckState.Indeterminate
                     f.txtAscii.Text = "A"
-                    f.btnASC2NUM.PerformClick()
                 End Sub)
+        app.ToCodes()
         app.WaitFor(Function() f.txtNumH.Text = "" AndAlso f.txtNumD.Text = ",65")
     End Sub
 End Class
