@@ -58,6 +58,15 @@ Public Class AppFixture
             End Sub)
     End Sub
 
+    ''' <summary>Puts text into a code box, presses its button and returns what the text box got.</summary>
+    Public Function Back(ByVal box As TextBox, ByVal button As Button, ByVal text As String) As String
+        Run(Sub()
+                box.Text = text
+                button.PerformClick()
+            End Sub)
+        Return [Get](Function() Form.txtAscii.Text)
+    End Function
+
     ''' <summary>Empties the four boxes and puts back the designer's separators and options.</summary>
     Public Sub Fresh()
         Run(Sub()

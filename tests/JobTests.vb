@@ -43,29 +43,17 @@ Public Class JobTests
 
     <Fact>
     Public Sub HexadecimalToText()
-        app.Run(Sub()
-                    f.txtNumH.Text = "42%D6%D0%41"
-                    f.btnNumH2ASC.PerformClick()
-                End Sub)
-        Assert.Equal("B中A", app.Get(Function() f.txtAscii.Text))
+        Assert.Equal("B中A", app.Back(f.txtNumH, f.btnNumH2ASC, "42%D6%D0%41"))
     End Sub
 
     <Fact>
     Public Sub DecimalToText()
-        app.Run(Sub()
-                    f.txtNumD.Text = "65,-10544,10544"
-                    f.btnNumD2ASC.PerformClick()
-                End Sub)
-        Assert.Equal("A中中", app.Get(Function() f.txtAscii.Text))
+        Assert.Equal("A中中", app.Back(f.txtNumD, f.btnNumD2ASC, "65,-10544,10544"))
     End Sub
 
     <Fact>
     Public Sub UnicodeToText()
-        app.Run(Sub()
-                    f.txtUni.Text = "0041,4e2d"
-                    f.btnUni2ASC.PerformClick()
-                End Sub)
-        Assert.Equal("A中", app.Get(Function() f.txtAscii.Text))
+        Assert.Equal("A中", app.Back(f.txtUni, f.btnUni2ASC, "0041,4e2d"))
     End Sub
 
     <Fact>

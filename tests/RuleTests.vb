@@ -10,15 +10,6 @@ Public Class RuleTests
         app.Fresh()
     End Sub
 
-    ''' <summary>Puts text into a code box, presses its button and returns what the text box got.</summary>
-    Private Function Back(ByVal box As TextBox, ByVal button As Button, ByVal text As String) As String
-        app.Run(Sub()
-                    box.Text = text
-                    button.PerformClick()
-                End Sub)
-        Return app.Get(Function() f.txtAscii.Text)
-    End Function
-
     Private Function BadCharacter(ByVal box As TextBox, ByVal button As Button) As String
         Dim message = app.Message(Sub() button.PerformClick())
         Return String.Join("|", message, app.Get(Function() f.txtAscii.Text), app.Get(Function() box.SelectionStart & "," & box.SelectionLength))
@@ -71,14 +62,14 @@ Public Class RuleTests
 
     <Fact>
     Public Sub SeparatorsInARowAreSkipped()
-        Assert.Equal("AB", Back(f.txtNumH, f.btnNumH2ASC, "%41%% 42"))
-        Assert.Equal("AB", Back(f.txtNumD, f.btnNumD2ASC, ",65,, 66"))
-        Assert.Equal("AB", Back(f.txtUni, f.btnUni2ASC, ",0041,, 0042"))
+        Assert.Equal("AB", app.Back(f.txtNumH, f.btnNumH2ASC, "%41%% 42"))
+        Assert.Equal("AB", app.Back(f.txtNumD, f.btnNumD2ASC, ",65,, 66"))
+        Assert.Equal("AB", app.Back(f.txtUni, f.btnUni2ASC, ",0041,, 0042"))
     End Sub
 
     <Fact>
     Public Sub HexadecimalLeadByteWithoutSecondByteIsDropped()
-        Assert.Equal("A", Back(f.txtNumH, f.btnNumH2ASC, "%41%D6"))
+        Assert.Equal("A", app.Back(f.txtNumH, f.btnNumH2ASC, "%41%D6"))
     End Sub
 
     <Fact>
