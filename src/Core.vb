@@ -191,9 +191,9 @@ Module Core
                             bb = i : Trans += 1
 
                         Else
-                            ' Values 129 to 65535 reach Chr negated, e.g. "200" becomes Chr(-200);
-                            ' 128 and below pass unchanged.
-                            If CInt(ikk) > 128 Then       '溢出指定在范围内反 在范围外正向循环溢出
+                            ' Values 129 to 32768 reach Chr negated, e.g. "200" becomes Chr(-200);
+                            ' 128 and below, and 32769 to 65535, pass unchanged.
+                            If CInt(ikk) > 128 And CInt(ikk) <= 32768 Then       '溢出指定在范围内反 在范围外正向循环溢出
                                 ikk = "-" + ikk
                             End If
 

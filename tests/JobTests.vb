@@ -48,7 +48,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub DecimalToText()
-        Assert.Equal("A中中", app.Back(f.txtNumD, f.btnNumD2ASC, "65,-10544,10544"))
+        Assert.Equal("A中中中", app.Back(f.txtNumD, f.btnNumD2ASC, "65,-10544,10544,54992"))
     End Sub
 
     <Fact>
