@@ -71,8 +71,8 @@ Module Core
                     For i = 1 To Len(Smsg)
                         Application.DoEvents()
                         sTmp = Mid(Smsg, i, 1)
-                        If Asc(sTmp) >= 128 Or Asc(sTmp) < 0 Then
-                            ' Codes of 128 or more, or negative, become two bytes each with its
+                        If Asc(sTmp) >= 256 Or Asc(sTmp) < 0 Then
+                            ' Codes of 256 or more, or negative, become two bytes each with its
                             ' own Sign, e.g. &HD6D0 gives Sign+"D6"+Sign+"D0".
                             AArray(i - 1) = Sign + Left(Right(Hex(Asc(sTmp)), 4), 2) + Sign + Right(Hex(Asc(sTmp)), 2)
                         Else
