@@ -260,6 +260,7 @@ Public Class frmASC2NUM
                 fStringFormat.Alignment = StringAlignment.Near
                 fStringFormat.LineAlignment = StringAlignment.Near
                 f.DrawString(Me.Text, Me.Font, Brushes.White, Me.topicbar.ClientRectangle, fStringFormat)
+                fStringFormat.Dispose() : f.Dispose()
                 Threading.Thread.Sleep(100)
             End While
         Catch ex As ObjectDisposedException
