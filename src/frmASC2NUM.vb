@@ -317,10 +317,10 @@ Public Class frmASC2NUM
         ' finish does not matter.
         Dim trdAsc2NumH As New Threading.Thread(AddressOf _trdAsc2NumH)
         Dim trdAsc2NumD As New Threading.Thread(AddressOf _trdAsc2NumD)
-        Dim trdAsc2Nniz As New Threading.Thread(AddressOf _trdAsc2Uni)
+        Dim trdAsc2Uni As New Threading.Thread(AddressOf _trdAsc2Uni)
         trdAsc2NumH.Start()
         trdAsc2NumD.Start()
-        trdAsc2Nniz.Start()
+        trdAsc2Uni.Start()
     End Sub
     Private Sub _trdAsc2NumH()
         txtNumH.Text = Core.Asc2NumH(txtAscii.Text, txtNumHSign.Text, cbxNumH.CheckState)
