@@ -211,8 +211,8 @@ Public Class frmASC2NUM
         ' The title redraw thread and the fade and conversion threads all set control properties
         ' directly. They depend on this switch being set before they start.
         Control.CheckForIllegalCrossThreadCalls = False
-        Dim tmp As New Threading.Thread(AddressOf ReDraw)
-        tmp.Start()
+        Dim trdReDraw As New Threading.Thread(AddressOf ReDraw)
+        trdReDraw.Start()
         btnMin.Image = ImageListBtn.Images(0)
         btnClose.Image = ImageListBtn.Images(3)
         btnTop.Image = ImageListBtn.Images(4)
