@@ -153,7 +153,7 @@ Module Core
         Dim Sout As String = ""
         If Smsg = "" Then Return Sout
         Dim i As Long, bb As Long, tmpZifu As Boolean
-        Dim StarI As String, ikk As String
+        Dim ikk As String
         Dim Asc2Str(0) As String
         bb = 1
         tmpZifu = False
